@@ -288,7 +288,7 @@ Public Class Form1
                     Chart1.ChartAreas(0).AxisY.Maximum = 50
                     ' The score is answered questions minus errors: 50 - 4 = 46. The Y axis tops
                     ' out at the 50 questions.
-                    Chart1.Series(0).Points.AddXY(Date.Now.ToLongDateString, Val(CDbl(decompte.Text.Replace("/50", "")) - Val(erreur.Text)))
+                    Chart1.Series(eleve.Text).Points.AddXY(Date.Now.ToLongDateString, Val(CDbl(decompte.Text.Replace("/50", "")) - Val(erreur.Text)))
                     Chart1.Series(eleve.Text).Label = "#VAL{N0}%"
                     Chart1.Series(eleve.Text).LabelForeColor = Color.Red
 
@@ -471,6 +471,8 @@ Public Class Form1
         TChrono.Enabled = True
         temps = New System.TimeSpan(0, 0, 0)
         TChrono.Start()
+        ' As after a right answer, the operation is drawn before the operands that depend on it.
+        If Aléatoires.Checked = True Then Call chooseImg()
         Call alleatoire2()
         Call alleatoire1()
         Call gestiontable()
@@ -710,7 +712,7 @@ Public Class Form1
         Try
             ' "0" is the designer value, shown before any test has run.
             If decompte.Text = "0" Then Exit Sub
-            Dim OQ As String = My.Computer.FileSystem.ReadAllText(F & eleve.Text & ".ini", System.Text.Encoding.ASCII)
+            Dim OQ As String = My.Computer.FileSystem.ReadAllText(F & eleve.Text & ".ini", System.Text.Encoding.UTF8)
             ' One record per day: the save is refused if today's long date string already appears
             ' in the file. That date format follows the system culture.
             If OQ.Contains(Date.Now.ToLongDateString) Then
@@ -718,7 +720,7 @@ Public Class Form1
             Else
                 Using w1 As IO.StreamWriter = IO.File.AppendText(F & eleve.Text & ".ini")
                     ' Record layout: date|student|mode|score %|time|errors.
-                    w1.WriteLine(Date.Now.ToLongDateString & "|" & eleve.Text & "|" & Me.Text & "|" & Val(compte.Text) - Val(erreur.Text) & " " & "%" & "|" & chrono.Text.Replace("temps ecoulé : ", "") & "|" & erreur.Text)
+                    w1.WriteLine(Date.Now.ToLongDateString & "|" & eleve.Text & "|" & Me.Text & "|" & Val(compte.Text) - Val(erreur.Text) & " " & "%" & "|" & chrono.Text.Replace("temps écoulé : ", "") & "|" & erreur.Text)
                     w1.Close()
                 End Using
                 resultats.Show()
@@ -730,7 +732,7 @@ Public Class Form1
     End Sub
 
     Private Sub maj_Click(sender As Object, e As EventArgs) Handles maj.Click
-
+        System.Diagnostics.Process.Start("https://www.maker-site.example/")
     End Sub
 
     Private Sub Chart1_Click(sender As Object, e As EventArgs) Handles Chart1.Click
