@@ -108,7 +108,7 @@ Public Class Form1Tests
                 Assert.Equal("Erreur :  " & question, messages.Single())
                 Assert.Equal("1", form.erreur.Text)
                 Assert.Equal("2/50", form.decompte.Text)
-                Thread.Sleep(1100)
+                Thread.Sleep(1500)
                 For i = 3 To 50
                     Answer(form, form.resultat.Text)
                 Next

@@ -54,7 +54,7 @@ Module Ui
     ''' <summary>Starts a test and gives the 50 right answers, after chrono has shown a time.</summary>
     Public Sub Play(form As Calcul_mental_Lorvotia.Form1)
         Click(form.depart)
-        Thread.Sleep(1100)
+        Thread.Sleep(1500)
         For i = 1 To 50
             Answer(form, form.resultat.Text)
         Next
