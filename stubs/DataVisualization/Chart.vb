@@ -27,7 +27,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Enum LegendStyle
         Column
-        Row
     End Enum
 
     Public Class TickMark
