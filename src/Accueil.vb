@@ -123,6 +123,12 @@ Public Class Accueil
                     MsgBox("Un utilisateur de ce nom existe deja ! Merci d'en choisir un autre.")
                 End If
             Next
+            ' The name becomes a file name in F, so a separator or a character that no file name
+            ' may hold is refused.
+            If prenomb.Text.IndexOfAny(System.IO.Path.GetInvalidFileNameChars()) >= 0 Or prenomb.Text.Contains("\") Then
+                verifuti.Text = "pris"
+                MsgBox("Ce prénom contient un caractère interdit ! Merci d'en choisir un autre.")
+            End If
             If verifuti.Text <> "pris" Then
                 ' Close releases the handle from File.Create, so the account file can be deleted
                 ' later. The account starts as an empty file.

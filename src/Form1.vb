@@ -17,8 +17,7 @@ Public Class Form1
                 If Text = "Divisions" Then
                     chiffrealeatoire1 = random.Next(1, 12)
                     ' c1 is an exact multiple of c2, so the quotient is the whole number k: c2 = 7
-                    ' and k = 3 give 21 : 7 = 3. With c2 = 0 this makes c1 = 0, a case division()
-                    ' handles.
+                    ' and k = 3 give 21 : 7 = 3. alleatoire2 draws no 0 divisor here.
                     divprov = Val(c2.Text) * chiffrealeatoire1
                     c1.Text = divprov
                 ElseIf Text = "Soustractions" Then
@@ -99,13 +98,13 @@ Public Class Form1
     Public Function alleatoire2()
         Try
             If table12.Checked = True Then
-                chiffrealeatoire2 = random.Next(0, 12)
+                chiffrealeatoire2 = random.Next(If(Text = "Divisions", 1, 0), 12)
                 c2.Text = chiffrealeatoire2
             ElseIf table13.Checked = True Then
-                chiffrealeatoire2 = random.Next(0, 16)
+                chiffrealeatoire2 = random.Next(If(Text = "Divisions", 1, 0), 16)
                 c2.Text = chiffrealeatoire2
             ElseIf table14.Checked = True Then
-                chiffrealeatoire2 = random.Next(0, 101)
+                chiffrealeatoire2 = random.Next(If(Text = "Divisions", 1, 0), 101)
                 c2.Text = chiffrealeatoire2
             Else
 
@@ -238,9 +237,9 @@ Public Class Form1
                     nombrederreur.Visible = True
                     MsgBox("Erreur :  " & c1.Text & " " & signal.Text & " " & c2.Text & " = " & resultat.Text)
                     resultuser.ForeColor = Color.Red
-                    ' Contains tests substrings, so a table is added only if its digits do not
-                    ' already appear in the list.
-                    If Not RichTextBox1.Text.Contains(c2.Text) Then
+                    ' Each table in the list follows " / ", so a table is added only if it is not
+                    ' listed yet.
+                    If Not (RichTextBox1.Text & " /").Contains(" / " & c2.Text & " /") Then
                         RichTextBox1.Text = RichTextBox1.Text & " / " & c2.Text
                     End If
                     err = Val(erreur.Text) + 1
@@ -289,7 +288,7 @@ Public Class Form1
                     ' The score is answered questions minus errors: 50 - 4 = 46. The Y axis tops
                     ' out at the 50 questions.
                     Chart1.Series(eleve.Text).Points.AddXY(Date.Now.ToLongDateString, Val(CDbl(decompte.Text.Replace("/50", "")) - Val(erreur.Text)))
-                    Chart1.Series(eleve.Text).Label = "#VAL{N0}%"
+                    Chart1.Series(eleve.Text).Label = "#VAL{N0}"
                     Chart1.Series(eleve.Text).LabelForeColor = Color.Red
 
                     Me.TabControl1.SelectedTab = Me.TabPage3
@@ -311,8 +310,8 @@ Public Class Form1
     End Sub
     Friend WithEvents TChrono As System.Timers.Timer
     ''' <summary>
-    ''' System.Timers.Timer raises Elapsed on a pool thread because no SynchronizingObject is set.
-    ''' Turning off the cross-thread check lets this method write to labels from that thread.
+    ''' The form is the timer's SynchronizingObject, so Elapsed and this method run on the form's
+    ''' thread.
     ''' </summary>
     Private Sub DisplayTime()
         CheckForIllegalCrossThreadCalls = False
@@ -466,6 +465,7 @@ Public Class Form1
         arreter.Visible = True
         resultuser.Focus()
         TChrono = New System.Timers.Timer
+        TChrono.SynchronizingObject = Me
         TChrono.Interval = 999
         TChrono.AutoReset = True
         TChrono.Enabled = True
@@ -710,8 +710,8 @@ Public Class Form1
     Private F As String = My.Application.GetEnvironmentVariable("UserProfile") & "\AppData\local\Lorvotia\CMN\"
     Private Sub sauvresult_Click(sender As Object, e As EventArgs) Handles sauvresult.Click
         Try
-            ' "0" is the designer value, shown before any test has run.
-            If decompte.Text = "0" Then Exit Sub
+            ' Only a finished test is saved: decompte reads "50/50" until the next start.
+            If decompte.Text <> "50/50" Then Exit Sub
             Dim OQ As String = My.Computer.FileSystem.ReadAllText(F & eleve.Text & ".ini", System.Text.Encoding.UTF8)
             ' One record per day: the save is refused if today's long date string already appears
             ' in the file. That date format follows the system culture.
@@ -720,7 +720,7 @@ Public Class Form1
             Else
                 Using w1 As IO.StreamWriter = IO.File.AppendText(F & eleve.Text & ".ini")
                     ' Record layout: date|student|mode|score %|time|errors.
-                    w1.WriteLine(Date.Now.ToLongDateString & "|" & eleve.Text & "|" & Me.Text & "|" & Val(compte.Text) - Val(erreur.Text) & " " & "%" & "|" & chrono.Text.Replace("temps écoulé : ", "") & "|" & erreur.Text)
+                    w1.WriteLine(Date.Now.ToLongDateString & "|" & eleve.Text & "|" & Me.Text & "|" & (Val(decompte.Text) - Val(erreur.Text)) * 100 / 50 & " " & "%" & "|" & chrono.Text.Replace("temps écoulé : ", "") & "|" & erreur.Text)
                     w1.Close()
                 End Using
                 resultats.Show()

@@ -30,7 +30,7 @@ Public Class AccueilTests
     End Sub
 
     <Fact>
-    Public Sub ValiderRefusesAnEmptyNameAndANameTakenInAnotherCase()
+    Public Sub ValiderRefusesAnEmptyNameANameTakenInAnotherCaseAndASeparator()
         Run(Sub(folder)
                 Dim accueil = Forms.Accueil
                 accueil.Show()
@@ -42,7 +42,11 @@ Public Class AccueilTests
                 Dim messages = CloseMessages()
                 accueil.prenomb.Text = "pAUL"
                 accueil.valider.PerformClick()
-                Assert.Equal({"Un utilisateur de ce nom existe deja ! Merci d'en choisir un autre."}, messages)
+                accueil.prenomb.Text = "Lea/Paul"
+                accueil.valider.PerformClick()
+                accueil.prenomb.Text = "Lea\Paul"
+                accueil.valider.PerformClick()
+                Assert.Equal({"Un utilisateur de ce nom existe deja ! Merci d'en choisir un autre.", "Ce prénom contient un caractère interdit ! Merci d'en choisir un autre.", "Ce prénom contient un caractère interdit ! Merci d'en choisir un autre."}, messages)
                 Assert.Equal(1, Directory.GetFiles(folder).Length)
                 Assert.True(accueil.Visible)
             End Sub)

@@ -67,7 +67,7 @@ Public Class Form1Tests
                 Assert.Equal("7", form.c2.Text)
                 Assert.InRange(CInt(form.c1.Text), 0, 11)
                 Assert.Equal(CStr(CInt(form.c1.Text) * 7), form.resultat.Text)
-                Thread.Sleep(2500)
+                Wait(2500)
                 Assert.Matches("^temps écoulé : 0[12] s$", form.chrono.Text)
                 Click(form.arreter)
             End Sub)
@@ -77,13 +77,18 @@ Public Class Form1Tests
     Public Sub AleatoiresDrawsEachQuestionsOperation()
         Run(Sub(folder)
                 Dim form = Open(folder, "Paul")
-                form.Aléatoires.Checked = True
                 Dim operations As New HashSet(Of String)
-                Click(form.depart)
                 For i = 1 To 40
+                    ' Every other question is the first one after Aléatoires is checked and Départ.
+                    If i Mod 2 = 1 Then
+                        form.multiplications.Checked = True
+                        form.Aléatoires.Checked = True
+                        Click(form.depart)
+                    End If
                     Dim a = CInt(form.c1.Text), b = CInt(form.c2.Text)
                     Dim expected = If(form.Text = "Additions", a + b, If(form.Text = "Soustractions", a - b, If(form.Text = "Multiplications", a * b, If(b = 0, 0, a \ b))))
                     Assert.Equal(CStr(expected), form.resultat.Text)
+                    Assert.True(form.Text <> "Soustractions" Or a > b)
                     operations.Add(form.Text)
                     Answer(form, form.resultat.Text)
                 Next
@@ -96,9 +101,16 @@ Public Class Form1Tests
     Public Sub AnswersCountErrorsAndTheFiftiethEndsOnTheResultsTab()
         Run(Sub(folder)
                 Dim form = Open(folder, "Paul")
+                Dim messages = CloseMessages()
+                For Each table In {form.table11, form.table1}
+                    table.Checked = True
+                    Click(form.depart)
+                    Answer(form, "999")
+                    Click(form.arreter)
+                Next
+                messages.Clear()
                 form.table7.Checked = True
                 Click(form.depart)
-                Dim messages = CloseMessages()
                 Answer(form, "")
                 Assert.Equal("0/100", form.decompte.Text)
                 Answer(form, form.resultat.Text)
@@ -108,7 +120,7 @@ Public Class Form1Tests
                 Assert.Equal("Erreur :  " & question, messages.Single())
                 Assert.Equal("1", form.erreur.Text)
                 Assert.Equal("2/50", form.decompte.Text)
-                Thread.Sleep(1500)
+                Wait(1500)
                 For i = 3 To 50
                     Answer(form, form.resultat.Text)
                 Next
@@ -118,7 +130,7 @@ Public Class Form1Tests
                 Assert.Matches("^Tu as mis .+ secondes\.$", form.nbrevitesse.Text)
                 Assert.Equal("Tu as eu 49 bonne(s) réponse(s)", form.nbrebonnereponse.Text)
                 Assert.Equal(49.0, form.Chart1.Series("Paul").Points.Single().YValue)
-                Assert.Equal("Tu dois reviser les tables de :  / 7", messages.Last())
+                Assert.Equal("Tu dois reviser les tables de :  / 11 / 1 / 7", messages.Last())
             End Sub)
     End Sub
 
@@ -147,7 +159,7 @@ Public Class Form1Tests
                 Assert.Equal("0/100", form.decompte.Text)
                 Assert.Equal("0", form.c1.Text)
                 Dim shown = form.chrono.Text
-                Thread.Sleep(1500)
+                Wait(1500)
                 Assert.Equal(shown, form.chrono.Text)
             End Sub)
     End Sub

@@ -51,13 +51,25 @@ Module Ui
         Return Forms.Form1
     End Function
 
-    ''' <summary>Starts a test and gives the 50 right answers, after chrono has shown a time.</summary>
-    Public Sub Play(form As Calcul_mental_Lorvotia.Form1)
+    ''' <summary>
+    ''' Starts a test and gives the 50 answers, after chrono has shown a time: all right, or the
+    ''' last one wrong.
+    ''' </summary>
+    Public Sub Play(form As Calcul_mental_Lorvotia.Form1, Optional lastWrong As Boolean = False)
         Click(form.depart)
-        Thread.Sleep(1500)
+        Wait(1500)
         For i = 1 To 50
-            Answer(form, form.resultat.Text)
+            Answer(form, If(lastWrong And i = 50, "999", form.resultat.Text))
         Next
+    End Sub
+
+    ''' <summary>Lets the time pass while the thread handles its messages, as the chrono's ticks.</summary>
+    Public Sub Wait(milliseconds As Integer)
+        Dim watch = Stopwatch.StartNew()
+        While watch.ElapsedMilliseconds < milliseconds
+            Application.DoEvents()
+            Thread.Sleep(20)
+        End While
     End Sub
 
     Public Sub Answer(form As Calcul_mental_Lorvotia.Form1, text As String)
