@@ -95,7 +95,7 @@ Public Class Accueil
             TextBox1.Text = ""
         Catch : End Try
     End Sub
-    Private Sub ListBox1_doubleclik(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.MouseDoubleClick
+    Private Sub ListBox1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.MouseDoubleClick
         Dim xpos As Integer
         Try
             If ListBox1.SelectedItem.ToString <> "" Then

@@ -197,7 +197,7 @@ Public Class Form1
             signedivise.Visible = False
         End If
     End Sub
-    Private Sub Form2_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Closing this form brings the home form back.
         Accueil.Show()
     End Sub
@@ -205,7 +205,7 @@ Public Class Form1
     ''' Only Enter is handled, and an empty answer is ignored. The answer is compared as text with
     ''' resultat.
     ''' </summary>
-    Private Sub resultuser_KeyDown_1(sender As Object, e As KeyEventArgs) Handles resultuser.KeyDown
+    Private Sub resultuser_KeyDown(sender As Object, e As KeyEventArgs) Handles resultuser.KeyDown
         Try
             Dim tot As Integer
             Dim err As Integer
@@ -448,10 +448,9 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Handles depart. Each start creates a new timer ticking about once a second and resets the
-    ''' elapsed time.
+    ''' Each start creates a new timer ticking about once a second and resets the elapsed time.
     ''' </summary>
-    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles depart.Click
+    Private Sub depart_Click(sender As Object, e As EventArgs) Handles depart.Click
 
         decompte.Text = "0/100"
         nombrederreur.Visible = False
@@ -712,10 +711,10 @@ Public Class Form1
         Try
             ' Only a finished test is saved: decompte reads "50/50" until the next start.
             If decompte.Text <> "50/50" Then Exit Sub
-            Dim OQ As String = My.Computer.FileSystem.ReadAllText(F & eleve.Text & ".ini", System.Text.Encoding.UTF8)
+            Dim contenu As String = My.Computer.FileSystem.ReadAllText(F & eleve.Text & ".ini", System.Text.Encoding.UTF8)
             ' One record per day: the save is refused if today's long date string already appears
             ' in the file. That date format follows the system culture.
-            If OQ.Contains(Date.Now.ToLongDateString) Then
+            If contenu.Contains(Date.Now.ToLongDateString) Then
                 MsgBox("Tu as deja fait un test aujourd hui." & vbLf & vbLf & "Tu as droit a un seul enregistrement par jour." & vbLf & vbLf & "Entraine toi et réessaies demain !")
             Else
                 Using w1 As IO.StreamWriter = IO.File.AppendText(F & eleve.Text & ".ini")
