@@ -70,9 +70,7 @@ Public Class Accueil
                 prenomb.Visible = False
                 Form1.eleve.Visible = True
                 Form1.eleve.Text = prenomb.Text
-                Dim xpos As Integer
-                xpos = Form1.TabPage1.Width
-                Form1.eleve.Left = xpos - Form1.eleve.Width
+                Form1.eleve.Left = Form1.TabPage1.Width - Form1.eleve.Width
                 prenomb.Text = ""
                 Form1.Show()
                 Me.Visible = False
@@ -85,7 +83,6 @@ Public Class Accueil
             ' With no selection, SelectedItem is Nothing, and the empty Catch ends the handler.
             If ListBox1.SelectedItem.ToString <> "" Then
                 TextBox1.Text = ListBox1.SelectedItem.ToString
-                TextBox1.Text = ListBox1.SelectedItem.ToString
                 ' The entry leaves the list before the file is deleted. If DeleteFile throws, the
                 ' file stays and reappears at the next refresh.
                 ListBox1.Items.Remove(ListBox1.SelectedItem)
@@ -96,14 +93,12 @@ Public Class Accueil
         Catch : End Try
     End Sub
     Private Sub ListBox1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1.MouseDoubleClick
-        Dim xpos As Integer
         Try
             If ListBox1.SelectedItem.ToString <> "" Then
                 TextBox1.Text = ListBox1.SelectedItem.ToString
                 Form1.eleve.Text = TextBox1.Text
                 Form1.eleve.Visible = True
-                xpos = Form1.TabPage1.Width
-                Form1.eleve.Left = xpos - Form1.eleve.Width
+                Form1.eleve.Left = Form1.TabPage1.Width - Form1.eleve.Width
                 Form1.Show()
                 Form1.TabControl1.SelectTab(0)
                 Me.Visible = False
@@ -139,10 +134,8 @@ Public Class Accueil
                 prenomb.Visible = False
                 Form1.eleve.Visible = True
                 Form1.eleve.Text = prenomb.Text
-                Dim xpos As Integer
-                xpos = Form1.TabPage1.Width
                 ' Right-aligns the pupil's name on the first tab of Form1.
-                Form1.eleve.Left = xpos - Form1.eleve.Width
+                Form1.eleve.Left = Form1.TabPage1.Width - Form1.eleve.Width
                 prenomb.Text = ""
                 Form1.Show()
                 Me.Visible = False

@@ -112,7 +112,7 @@ Public Class Form1
                     If t.CheckState = CheckState.Checked Then
                         ' The table number is the checkbox name without "table", so table7 gives
                         ' 7.
-                        c2.Text = t.Name.Replace("table", "").ToString
+                        c2.Text = t.Name.Replace("table", "")
                     End If
                 Next t
             End If
@@ -181,10 +181,8 @@ Public Class Form1
         c2.Left = PictureBox3.Left + PictureBox3.Width \ 2 - c2.Width \ 2
     End Sub
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim TabWidth As Integer
-        TabWidth = TabPage1.Width
         ' Keeps the student name right-aligned, 8 px from the tab edge.
-        eleve.Left = TabWidth - (eleve.Width + 8)
+        eleve.Left = TabPage1.Width - (eleve.Width + 8)
         maj.Left = maj.Parent.Width \ 2 - maj.Width \ 2
         retouraccueil.Left = retouraccueil.Parent.Width \ 2 - retouraccueil.Width \ 2
         sauvresult.Left = sauvresult.Parent.Width \ 2 - sauvresult.Width \ 2
@@ -287,7 +285,7 @@ Public Class Form1
                     Chart1.ChartAreas(0).AxisY.Maximum = 50
                     ' The score is answered questions minus errors: 50 - 4 = 46. The Y axis tops
                     ' out at the 50 questions.
-                    Chart1.Series(eleve.Text).Points.AddXY(Date.Now.ToLongDateString, Val(CDbl(decompte.Text.Replace("/50", "")) - Val(erreur.Text)))
+                    Chart1.Series(eleve.Text).Points.AddXY(Date.Now.ToLongDateString, CDbl(decompte.Text.Replace("/50", "")) - Val(erreur.Text))
                     Chart1.Series(eleve.Text).Label = "#VAL{N0}"
                     Chart1.Series(eleve.Text).LabelForeColor = Color.Red
 
@@ -298,8 +296,7 @@ Public Class Form1
                     nbrebonnereponse.Text = "Tu as eu " & Val(decompte.Text.Replace("/50", "")) - Val(erreur.Text) & " bonne(s) réponse(s)"
                     ' The list contains "/" only after at least one error.
                     If RichTextBox1.Text.Contains("/") Then
-                        Dim tables = "Tu dois reviser les tables de : " & RichTextBox1.Text
-                        MsgBox(tables)
+                        MsgBox("Tu dois reviser les tables de : " & RichTextBox1.Text)
                     End If
 
                 End If
@@ -317,15 +314,10 @@ Public Class Form1
         CheckForIllegalCrossThreadCalls = False
         Dim TimeStr As String
         TimeStr = temps.ToString
-        TimeStr = Replace(TimeStr, ":", ":", 1, 1)
-        TimeStr = Replace(TimeStr, ":", ":", 1, 1)
-        TimeStr = TimeStr + ""
         ' Example: 00:02:05 loses "00:", and its remaining colon becomes " min ", giving "02 min
         ' 05 s".
         chrono.Text = "temps écoulé : " + TimeStr.Replace("00:", "").Replace(":", " min ") + " s"
-        Dim TabWidth As Integer
-        TabWidth = TabPage1.Width
-        chrono.Left = TabWidth - (chrono.Width)
+        chrono.Left = TabPage1.Width - chrono.Width
     End Sub
     Private temps As TimeSpan
     Private Sub TChrono_Elapsed(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs) Handles TChrono.Elapsed
